@@ -4,11 +4,15 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set in the designer, so this load replaces any rows already in the
         ' table rather than adding to them.
+        ' Mono moves the grid's current cell onto its new-row placeholder while Fill loads the
+        ' table, which calls AddNew and breaks off the refresh, leaving grid and fields empty.
+        DataGridView1.AllowUserToAddRows = False
         Me.MRC___StatusTableAdapter.Fill(Me._PELTALIN_County_Hunter___ZALTAZODataSet1._MRC___Status)
 
     End Sub
 
     Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
+        btnedit_Click(sender, e)
 
     End Sub
 
@@ -51,6 +55,8 @@ Public Class Form1
     Private Sub btnedit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
         ' Adds a blank row and makes it current; it reaches the database only after Save.
         Me.MRCStatusBindingSource.AddNew()
+        ' Mono's AddNew leaves Position on the old record; the blank row is the last one.
+        Me.MRCStatusBindingSource.MoveLast()
 
     End Sub
 

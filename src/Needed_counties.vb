@@ -41,7 +41,7 @@ Public Class Needed_counties
 
     Private Sub btnMoveQso_Click(sender As Object, e As EventArgs) Handles btnMoveQso.Click
         Dim xx As Integer = DataGridView2.Rows.Count - 1
-        For a As Integer = 1 To xx
+        For a As Integer = 0 To xx
             Dim exist As Boolean = False
             If CBool(DataGridView2.Rows(a).Cells(7).Value) = True Then
                 Dim rowObj As DataGridViewRow = DataGridView2.Rows(a)
@@ -67,7 +67,6 @@ Public Class Needed_counties
                 End If
             End If
         Next
-        DataGridView3.DataSource = dt
     End Sub
 
     Private Sub txtmCall_TextChanged(sender As Object, e As EventArgs) Handles txtmCall.TextChanged

@@ -1,0 +1,3 @@
+CREATE TABLE [QSO - Master] ([ID] INTEGER PRIMARY KEY, [Call] TEXT, [County ID] INTEGER, [Date] TEXT, [Time] TEXT, [Frequency] TEXT, [Mode] TEXT, [RST - Mine] INTEGER);
+CREATE TABLE [MRC - Control] ([ID] INTEGER PRIMARY KEY, [County] TEXT, [State ID] TEXT, [QSO Id] INTEGER);
+CREATE TABLE [MRC - Status] ([MRC ID] INTEGER PRIMARY KEY, [MRC Sent Date] DATETIME, [MRC Returned Date] DATETIME, [Sent Via] TEXT);
