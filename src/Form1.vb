@@ -79,10 +79,10 @@ Public Class Form1
         Dim row As Object
 
         app = "Form1"
-        dgv = app.WinFormsObject("Form1").WinFormsObject("dataGridView1")
+        dgv = DataGridView1
         row = FindRow(dgv, "MRC ID", txtbSearch.Text)
         If row >= 0 Then
-            dgv.ClickCell(row, "MRC ID")
+            dgv.CurrentCell = dgv.Rows(row).Cells(0)
         Else
             MsgBox("Row was not found.")
         End If
@@ -91,9 +91,9 @@ Public Class Form1
 
     Function FindRow(Grid, ColumnId, Value)
         Dim i
-        For i = 0 To Grid.wRowCount - 1
+        For i = 0 To Grid.RowCount - 1
             With Grid
-                If .wValue(i, ColumnId) = txtbSearch.Text Then FindRow = i : Exit Function
+                If Convert.ToString(.Rows(i).DataBoundItem(ColumnId)) = txtbSearch.Text Then FindRow = i : Exit Function
             End With
         Next
         FindRow = -1

@@ -50,6 +50,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SearchMakesTheFoundRecordCurrent()
+        main.btnSearch.Visible = True ' hidden in the designer, and a hidden button takes no click
+        main.txtbSearch.Text = "104"
+        main.btnSearch.PerformClick()
+        Assert.Equal("104", main.txtbMRCNumber.Text)
+        Assert.Equal(2, main.DataGridView1.CurrentRow.Index)
+        main.txtbSearch.Text = "999"
+        Assert.Equal(1, TestDatabase.ClickPastMessage(main.btnSearch))
+        Assert.Equal("104", main.txtbMRCNumber.Text)
+    End Sub
+
+    <Fact>
     Public Sub NewThenSaveInsertsTheTypedRecord()
         main.btnNew.PerformClick()
         Assert.Equal("", main.txtbMRCNumber.Text)
