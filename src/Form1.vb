@@ -74,15 +74,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
-        Dim app As Object
-        Dim dgv As Object
         Dim row As Object
 
-        app = "Form1"
-        dgv = DataGridView1
-        row = FindRow(dgv, "MRC ID", txtbSearch.Text)
+        row = FindRow(DataGridView1, "MRC ID", txtbSearch.Text)
         If row >= 0 Then
-            dgv.CurrentCell = dgv.Rows(row).Cells(0)
+            DataGridView1.CurrentCell = DataGridView1.Rows(row).Cells(0)
         Else
             MsgBox("Row was not found.")
         End If
