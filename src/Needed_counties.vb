@@ -40,14 +40,12 @@ Public Class Needed_counties
     End Sub
 
     Private Sub btnMoveQso_Click(sender As Object, e As EventArgs) Handles btnMoveQso.Click
-        Dim xx As Integer = DataGridView2.Rows.Count - 1
-        For a As Integer = 0 To xx
+        For a As Integer = 0 To DataGridView2.Rows.Count - 1
             Dim exist As Boolean = False
             If CBool(DataGridView2.Rows(a).Cells(7).Value) = True Then
                 Dim rowObj As DataGridViewRow = DataGridView2.Rows(a)
                 If DataGridView3.Rows.Count > 0 Then
-                    Dim xx1 As Integer = DataGridView3.Rows.Count
-                    For b As Integer = 0 To xx1 - 1
+                    For b As Integer = 0 To DataGridView3.Rows.Count - 1
                         ' A row is skipped when its Call already appears in DataGridView3, so at
                         ' most one contact per call is moved, even for different counties.
                         If rowObj.Cells.Item(0).Value.ToString = CStr(DataGridView3.Rows(b).Cells.Item(0).Value) Then
